@@ -215,45 +215,45 @@ Partial Public Class Form1
             ' combo text as the family name. The size is in points.
             If ComboBox2.SelectedIndex = 0 Then
                 ' The 16 branches cover every combination of the four style boxes. The FontStyle
-                ' values are separate bits, so adding them works the same as Or.
+                ' values are separate bits, combined with Or.
                 If CheckBoxB1.Checked = True And CheckBoxI1.Checked = True And CheckBoxU1.Checked = True And CheckBoxS1.Checked = True Then
-                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Bold + FontStyle.Italic + FontStyle.Underline + FontStyle.Strikeout)
+                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Bold Or FontStyle.Italic Or FontStyle.Underline Or FontStyle.Strikeout)
 
                 ElseIf CheckBoxB1.Checked = True And CheckBoxI1.Checked = True And CheckBoxU1.Checked = True And CheckBoxS1.Checked = False Then
-                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Bold + FontStyle.Italic + FontStyle.Underline)
+                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Bold Or FontStyle.Italic Or FontStyle.Underline)
 
                 ElseIf CheckBoxB1.Checked = True And CheckBoxI1.Checked = True And CheckBoxU1.Checked = False And CheckBoxS1.Checked = True Then
-                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Bold + FontStyle.Italic + FontStyle.Strikeout)
+                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Bold Or FontStyle.Italic Or FontStyle.Strikeout)
 
                 ElseIf CheckBoxB1.Checked = True And CheckBoxI1.Checked = True And CheckBoxU1.Checked = False And CheckBoxS1.Checked = False Then
-                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Bold + FontStyle.Italic)
+                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Bold Or FontStyle.Italic)
 
                 ElseIf CheckBoxB1.Checked = True And CheckBoxI1.Checked = False And CheckBoxU1.Checked = True And CheckBoxS1.Checked = True Then
-                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Bold + FontStyle.Underline + FontStyle.Strikeout)
+                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Bold Or FontStyle.Underline Or FontStyle.Strikeout)
 
                 ElseIf CheckBoxB1.Checked = True And CheckBoxI1.Checked = False And CheckBoxU1.Checked = True And CheckBoxS1.Checked = False Then
-                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Bold + FontStyle.Underline)
+                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Bold Or FontStyle.Underline)
 
                 ElseIf CheckBoxB1.Checked = True And CheckBoxI1.Checked = False And CheckBoxU1.Checked = False And CheckBoxS1.Checked = True Then
-                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Bold + FontStyle.Strikeout)
+                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Bold Or FontStyle.Strikeout)
 
                 ElseIf CheckBoxB1.Checked = True And CheckBoxI1.Checked = False And CheckBoxU1.Checked = False And CheckBoxS1.Checked = False Then
                     Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Bold)
 
                 ElseIf CheckBoxB1.Checked = False And CheckBoxI1.Checked = True And CheckBoxU1.Checked = True And CheckBoxS1.Checked = True Then
-                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Italic + FontStyle.Underline + FontStyle.Strikeout)
+                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Italic Or FontStyle.Underline Or FontStyle.Strikeout)
 
                 ElseIf CheckBoxB1.Checked = False And CheckBoxI1.Checked = True And CheckBoxU1.Checked = True And CheckBoxS1.Checked = False Then
-                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Italic + FontStyle.Underline)
+                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Italic Or FontStyle.Underline)
 
                 ElseIf CheckBoxB1.Checked = False And CheckBoxI1.Checked = True And CheckBoxU1.Checked = False And CheckBoxS1.Checked = True Then
-                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Italic + FontStyle.Strikeout)
+                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Italic Or FontStyle.Strikeout)
 
                 ElseIf CheckBoxB1.Checked = False And CheckBoxI1.Checked = True And CheckBoxU1.Checked = False And CheckBoxS1.Checked = False Then
                     Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Italic)
 
                 ElseIf CheckBoxB1.Checked = False And CheckBoxI1.Checked = False And CheckBoxU1.Checked = True And CheckBoxS1.Checked = True Then
-                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Underline + FontStyle.Strikeout)
+                    Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Underline Or FontStyle.Strikeout)
 
                 ElseIf CheckBoxB1.Checked = False And CheckBoxI1.Checked = False And CheckBoxU1.Checked = True And CheckBoxS1.Checked = False Then
                     Font1 = New Font("Microsoft Sans Serif", CInt(TSizeBox1.Text), FontStyle.Underline)
@@ -268,43 +268,43 @@ Partial Public Class Form1
                 End If
             Else
                 If CheckBoxB1.Checked = True And CheckBoxI1.Checked = True And CheckBoxU1.Checked = True And CheckBoxS1.Checked = True Then
-                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Bold + FontStyle.Italic + FontStyle.Underline + FontStyle.Strikeout)
+                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Bold Or FontStyle.Italic Or FontStyle.Underline Or FontStyle.Strikeout)
 
                 ElseIf CheckBoxB1.Checked = True And CheckBoxI1.Checked = True And CheckBoxU1.Checked = True And CheckBoxS1.Checked = False Then
-                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Bold + FontStyle.Italic + FontStyle.Underline)
+                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Bold Or FontStyle.Italic Or FontStyle.Underline)
 
                 ElseIf CheckBoxB1.Checked = True And CheckBoxI1.Checked = True And CheckBoxU1.Checked = False And CheckBoxS1.Checked = True Then
-                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Bold + FontStyle.Italic + FontStyle.Strikeout)
+                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Bold Or FontStyle.Italic Or FontStyle.Strikeout)
 
                 ElseIf CheckBoxB1.Checked = True And CheckBoxI1.Checked = True And CheckBoxU1.Checked = False And CheckBoxS1.Checked = False Then
-                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Bold + FontStyle.Italic)
+                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Bold Or FontStyle.Italic)
 
                 ElseIf CheckBoxB1.Checked = True And CheckBoxI1.Checked = False And CheckBoxU1.Checked = True And CheckBoxS1.Checked = True Then
-                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Bold + FontStyle.Underline + FontStyle.Strikeout)
+                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Bold Or FontStyle.Underline Or FontStyle.Strikeout)
 
                 ElseIf CheckBoxB1.Checked = True And CheckBoxI1.Checked = False And CheckBoxU1.Checked = True And CheckBoxS1.Checked = False Then
-                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Bold + FontStyle.Underline)
+                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Bold Or FontStyle.Underline)
 
                 ElseIf CheckBoxB1.Checked = True And CheckBoxI1.Checked = False And CheckBoxU1.Checked = False And CheckBoxS1.Checked = True Then
-                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Bold + FontStyle.Strikeout)
+                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Bold Or FontStyle.Strikeout)
 
                 ElseIf CheckBoxB1.Checked = True And CheckBoxI1.Checked = False And CheckBoxU1.Checked = False And CheckBoxS1.Checked = False Then
                     Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Bold)
 
                 ElseIf CheckBoxB1.Checked = False And CheckBoxI1.Checked = True And CheckBoxU1.Checked = True And CheckBoxS1.Checked = True Then
-                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Italic + FontStyle.Underline + FontStyle.Strikeout)
+                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Italic Or FontStyle.Underline Or FontStyle.Strikeout)
 
                 ElseIf CheckBoxB1.Checked = False And CheckBoxI1.Checked = True And CheckBoxU1.Checked = True And CheckBoxS1.Checked = False Then
-                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Italic + FontStyle.Underline)
+                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Italic Or FontStyle.Underline)
 
                 ElseIf CheckBoxB1.Checked = False And CheckBoxI1.Checked = True And CheckBoxU1.Checked = False And CheckBoxS1.Checked = True Then
-                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Italic + FontStyle.Strikeout)
+                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Italic Or FontStyle.Strikeout)
 
                 ElseIf CheckBoxB1.Checked = False And CheckBoxI1.Checked = True And CheckBoxU1.Checked = False And CheckBoxS1.Checked = False Then
                     Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Italic)
 
                 ElseIf CheckBoxB1.Checked = False And CheckBoxI1.Checked = False And CheckBoxU1.Checked = True And CheckBoxS1.Checked = True Then
-                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Underline + FontStyle.Strikeout)
+                    Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Underline Or FontStyle.Strikeout)
 
                 ElseIf CheckBoxB1.Checked = False And CheckBoxI1.Checked = False And CheckBoxU1.Checked = True And CheckBoxS1.Checked = False Then
                     Font1 = New Font(ComboBox2.Text, CInt(TSizeBox1.Text), FontStyle.Underline)
@@ -411,6 +411,13 @@ Partial Public Class Form1
 
     Private Sub PictureBoxL1_MouseLeave(sender As System.Object, e As System.EventArgs) Handles PictureBoxL1.MouseLeave
         Me.Cursor = System.Windows.Forms.Cursors.Default
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the grab point inside the box, which MouseMove measures the pointer's travel from.
+    ''' </summary>
+    Private Sub PictureBoxL1_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxL1.MouseDown
+        PanStartPoint = New Point(e.X, e.Y)
     End Sub
 
     ''' <summary>

@@ -252,13 +252,13 @@ Partial Public Class Form1
                         ' does not exist, Save throws and the Catch handles it. Two sources with
                         ' the same base name in different folders write to the same file, and the
                         ' later one wins.
-                        Marked.Save(Form2.PathBox2.Text & "\" & Form2.FolderBox0.Text & "\" & Path2 & ".bmp", System.Drawing.Imaging.ImageFormat.Bmp)
+                        Marked.Save(IO.Path.Combine(Form2.PathBox2.Text, Form2.FolderBox0.Text, Path2 & ".bmp"), System.Drawing.Imaging.ImageFormat.Bmp)
                     ElseIf Form2.RadioButtonB2.Checked = True Then
-                        Marked.Save(Form2.PathBox2.Text & "\" & Form2.FolderBox0.Text & "\" & Path2 & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                        Marked.Save(IO.Path.Combine(Form2.PathBox2.Text, Form2.FolderBox0.Text, Path2 & ".jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
                     ElseIf Form2.RadioButtonB3.Checked = True Then
-                        Marked.Save(Form2.PathBox2.Text & "\" & Form2.FolderBox0.Text & "\" & Path2 & ".png", System.Drawing.Imaging.ImageFormat.Png)
+                        Marked.Save(IO.Path.Combine(Form2.PathBox2.Text, Form2.FolderBox0.Text, Path2 & ".png"), System.Drawing.Imaging.ImageFormat.Png)
                     ElseIf Form2.RadioButtonB4.Checked = True Then
-                        Marked.Save(Form2.PathBox2.Text & "\" & Form2.FolderBox0.Text & "\" & Path2 & ".tif", System.Drawing.Imaging.ImageFormat.Tiff)
+                        Marked.Save(IO.Path.Combine(Form2.PathBox2.Text, Form2.FolderBox0.Text, Path2 & ".tif"), System.Drawing.Imaging.ImageFormat.Tiff)
                     End If
 
                     ' Counts only images that got through loading, drawing and the save step
