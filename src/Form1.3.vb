@@ -692,7 +692,7 @@ Partial Public Class Form1
         Dim SFile As String
         ' IndexBox1 holds the selected row index as text. MenuItems1_Tick enables this item while
         ' iSelect is True.
-        SFile = ListView1.Items(IndexBox1.Text).SubItems(3).Text
+        SFile = ListView1.Items(CInt(IndexBox1.Text)).SubItems(3).Text
 
 
         ' When set006 is "1", the image is deleted without asking.
@@ -743,7 +743,7 @@ Partial Public Class Form1
         Dim dR As Boolean = False
         Dim SFile As String
         If IndexBox1.Text <> "" Then
-            SFile = ListView1.Items(IndexBox1.Text).SubItems(3).Text
+            SFile = ListView1.Items(CInt(IndexBox1.Text)).SubItems(3).Text
         End If
 
 
@@ -771,6 +771,10 @@ Partial Public Class Form1
                 ListView1.Items.Clear()
                 iSelect = False
                 IndexBox1.Text = ""
+                PictureBox1.Image = Nothing
+                If Form4Box1.Text = "1" Then
+                    Form4.PictureBox4.Image = Nothing
+                End If
 
 
             End Try

@@ -10,6 +10,7 @@ Imports System.Reflection
 Friend Module Ui
 
     Private Pump As Control
+    Private ReadOnly Watches As New List(Of Timer)
 
     Sub Run(work As Action)
         If Pump Is Nothing Then
@@ -65,6 +66,7 @@ Friend Module Ui
     ''' before the start.
     ''' </summary>
     Function StartForm1(Optional savedSettings As String = Nothing) As UltraMarks.Form1
+        StopAnswers()
         Dim forms = Ui.Forms
         forms.Form1 = Nothing
         forms.Form2 = Nothing
@@ -146,6 +148,7 @@ Friend Module Ui
         Dim seen As New List(Of String)
         Dim before = System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
         Dim watch As New Timer With {.Interval = 50}
+        Watches.Add(watch)
         AddHandler watch.Tick, Sub()
                                    Dim dialog = System.Windows.Forms.Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(w) w.Visible AndAlso w.Modal AndAlso Not before.Contains(w))
                                    If dialog Is Nothing Then Exit Sub
@@ -158,6 +161,12 @@ Friend Module Ui
         Return seen
     End Function
 
+    ''' <summary>Stops waiting for the windows that Answer still waits for.</summary>
+    Sub StopAnswers()
+        Watches.ForEach(Sub(w) w.Dispose())
+        Watches.Clear()
+    End Sub
+
     ''' <summary>Presses the button of a window whose caption is text, its ampersand aside.</summary>
     Sub Press(dialog As Form, text As String)
         AllControls(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = text).PerformClick()
@@ -169,7 +178,20 @@ Friend Module Ui
 
     ''' <summary>Raises a control's own event, as the window system does, through its On method.</summary>
     Sub Raise(target As Control, eventName As String, args As EventArgs)
-        GetType(Control).GetMethod("On" & eventName, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
+        target.GetType().GetMethod("On" & eventName, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
     End Sub
+    ''' <summary>How much darker than white an image is, all pixels summed: what marks it.</summary>
+    Function Ink(image As Image) As Long
+        Dim sum As Long = 0
+        Using b As New Bitmap(image)
+            For y = 0 To b.Height - 1
+                For x = 0 To b.Width - 1
+                    Dim p = b.GetPixel(x, y)
+                    sum += 765 - p.R - p.G - p.B
+                Next
+            Next
+        End Using
+        Return sum
+    End Function
 
 End Module
