@@ -1032,6 +1032,7 @@ Partial Class Form1
         '
         'TextBoxR1
         '
+        Me.TextBoxR1.ContextMenuStrip = Me.ContextMenuStrip1
         Me.TextBoxR1.Location = New System.Drawing.Point(460, 80)
         Me.TextBoxR1.Name = "TextBoxR1"
         Me.TextBoxR1.Size = New System.Drawing.Size(160, 52)

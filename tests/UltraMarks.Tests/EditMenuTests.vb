@@ -7,21 +7,24 @@ Public Class EditMenuTests
     Public Sub TheMainWindowsEditMenusActOnTheFocusedTextBox()
         Ui.Run(Sub()
                    Dim f = Ui.StartForm1()
+                   Dim menu = f.TextBoxR1.ContextMenuStrip
+                   Assert.NotNull(menu)
+                   Dim item = Function(text As String) menu.Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = text)
                    f.ActiveControl = f.TextBoxR1
-                   Assert.True(Ui.WaitFor(Function() f.CutToolStripMenuItem.Enabled AndAlso f.CutToolStripMenuItem1.Enabled))
+                   Assert.True(Ui.WaitFor(Function() f.CutToolStripMenuItem.Enabled AndAlso item("Cut").Enabled))
                    f.SelectAllToolStripMenuItem.PerformClick()
                    Assert.Equal("Hello, World!", f.TextBoxR1.SelectedText)
                    f.CutToolStripMenuItem.PerformClick()
                    Assert.Equal("", f.TextBoxR1.Text)
                    f.PasteToolStripMenuItem.PerformClick()
-                   f.PasteToolStripMenuItem1.PerformClick()
+                   item("Paste").PerformClick()
                    Assert.Equal("Hello, World!Hello, World!", f.TextBoxR1.Text.TrimEnd())
-                   f.SelectAllToolStripMenuItem1.PerformClick()
-                   f.CutToolStripMenuItem1.PerformClick()
+                   item("Select All").PerformClick()
+                   item("Cut").PerformClick()
                    Assert.Equal("", f.TextBoxR1.Text)
 
                    f.ActiveControl = f.ComboBox1
-                   Assert.True(Ui.WaitFor(Function() Not f.CutToolStripMenuItem.Enabled AndAlso Not f.PasteToolStripMenuItem1.Enabled))
+                   Assert.True(Ui.WaitFor(Function() Not f.CutToolStripMenuItem.Enabled AndAlso Not item("Paste").Enabled))
                End Sub)
     End Sub
 
