@@ -45,11 +45,9 @@ Public Class DialogTests
                    p.Left = f.Left + 60
                    p.SaveButton1.PerformClick()
 
-                   Dim doc As New Xml.XmlDocument()
-                   doc.Load(f.settingsxml0)
-                   Assert.Equal("1", doc.SelectSingleNode("Data/set006").InnerText)
-                   Assert.Equal("4", doc.SelectSingleNode("Data/set004").InnerText)
-                   Assert.Equal(exportFolder, doc.SelectSingleNode("Data/set003").InnerText)
+                   Assert.Equal("1", StartTests.Saved("set006"))
+                   Assert.Equal("4", StartTests.Saved("set004"))
+                   Assert.Equal(exportFolder, StartTests.Saved("set003"))
                    Assert.Equal("1", B02_Read.set001)
                    Assert.Equal("1", B02_Read.set006)
                    Assert.Equal(exportFolder, B02_Read.set003)

@@ -3,7 +3,7 @@ Imports UltraMarks
 ''' <summary>Jobs 1 and 2: the start behind the trial check, and the window's place kept.</summary>
 Public Class StartTests
 
-    Private Shared Function Saved(node As String) As String
+    Friend Shared Function Saved(node As String) As String
         Dim doc As New Xml.XmlDocument()
         doc.Load(Ui.Forms.Form1.settingsxml0)
         Return doc.SelectSingleNode("Data/" & node).InnerText
