@@ -159,9 +159,9 @@ Partial Public Class Form1
 
     Private Sub AboutMyAppToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutMyAppToolStripMenuItem.Click
 
-        Startup1.ShowDialog()
         Startup1.Top = Me.Top + 100
         Startup1.Left = Me.Left + ((Me.Width - Startup1.Width) / 2)
+        Startup1.ShowDialog()
 
 
     End Sub
@@ -471,6 +471,7 @@ Partial Public Class Form1
                 iH = img1.Height
                 iJ = Height80(img1, img1.Width, img1.Height)
                 iT = "80"
+                img1.Dispose()
 
                 ' The columns are 0 full path, 1 width, 2 height, 3 file name, 4 thumbnail width
                 ' at height 80, 5 thumbnail height, and 6 "1". Other code reads them by these
@@ -490,6 +491,7 @@ Partial Public Class Form1
             Catch ex As FileLoadException
                 MsgBox(AppTitle & " cannot load the selected file.", MsgBoxStyle.OkOnly)
             Catch ex As Exception
+                MsgBox(AppTitle & " cannot load the selected file.", MsgBoxStyle.OkOnly)
             End Try
         End If
 
@@ -534,6 +536,7 @@ Partial Public Class Form1
         g = Graphics.FromImage(b)
         g.InterpolationMode = Quality
         g.DrawImage(Source, rec)
+        g.Dispose()
 
         Return b
     End Function
@@ -562,6 +565,7 @@ Partial Public Class Form1
         g = Graphics.FromImage(b)
         g.InterpolationMode = Quality
         g.DrawImage(Source, rec)
+        g.Dispose()
 
         Return b
     End Function
@@ -588,6 +592,17 @@ Partial Public Class Form1
 
         Dim xx As Integer
         xx = ListView1.Items.Count - 1
+
+        ' The boxes of the last call leave the panel with their thumbnails, so they do not pile up
+        ' under the new ones.
+        If PictureBoxArray IsNot Nothing Then
+            For Each Old As PictureBox In PictureBoxArray
+                If Old IsNot Nothing Then
+                    If Old.Image IsNot Nothing Then Old.Image.Dispose()
+                    Old.Dispose()
+                End If
+            Next
+        End If
         ReDim PictureBoxArray(xx)
 
         Dim i As Integer
@@ -624,6 +639,7 @@ Partial Public Class Form1
                 image1.Dispose()
 
                 PictureBoxArray(i).Image = RescaleH80(img1)
+                img1.Dispose()
 
             End If
 

@@ -147,6 +147,8 @@ Partial Public Class Form1
         End If
         G.DrawString(wText, wFont, wBrush1, H, V)
         G.InterpolationMode = Quality
+        G.Dispose()
+        Mask.Dispose()
         Return Output
     End Function
 
@@ -197,7 +199,9 @@ Partial Public Class Form1
             ' Maps percent to alpha as 2.55 * percent, rounded to an Integer. For example, 50
             ' gives 127.5, which rounds to 128, and 100 gives 255. A value above 100 or below 0
             ' goes outside 0..255, so FromArgb throws and the Catch skips the redraw.
+            If Brush1 IsNot Nothing Then Brush1.Dispose()
             Brush1 = New SolidBrush(Color.FromArgb((255 / 100) * CInt(OpaBox1.Text), Color1))
+            If Brush2 IsNot Nothing Then Brush2.Dispose()
             Brush2 = New SolidBrush(Color.FromArgb((255 / 100) * CInt(OpaBox2.Text), sColorBox1.BackColor))
 
 
@@ -207,12 +211,14 @@ Partial Public Class Form1
             Dim imgG As New Bitmap(iString)
 
 
+            If Img1 IsNot Nothing Then Img1.Dispose()
             Img1 = New Bitmap(imgG)
             imgG.Dispose()
 
 
             ' The first font entry maps to "Microsoft Sans Serif"; any other entry passes the
             ' combo text as the family name. The size is in points.
+            If Font1 IsNot Nothing Then Font1.Dispose()
             If ComboBox2.SelectedIndex = 0 Then
                 ' The 16 branches cover every combination of the four style boxes. The FontStyle
                 ' values are separate bits, combined with Or.
@@ -325,6 +331,9 @@ Partial Public Class Form1
             PictureBox1.Width = Img1.Width
             PictureBox1.Height = Img1.Height
 
+            ' The images shown until now are released once their replacements are drawn.
+            Dim Shown As Image = PictureBox1.Image
+            Dim Mini As Image = Form4.PictureBox4.Image
             If CheckBox1.Checked = True Then
 
                 PictureBox1.Image = Watermark(Img1, TextBoxR1.Text, Font1, Brush1, CInt(XBox1.Text), CInt(YBox1.Text), CInt(TSizeBox1.Text), True, Brush2, tX, tY, InterpolationMode.HighQualityBicubic)
@@ -336,10 +345,16 @@ Partial Public Class Form1
             If CheckBox1.Checked = True Then
                 ' The mini preview renders the watermark again and rescales it to the Form4 size
                 ' less fixed margins.
-                Form4.PictureBox4.Image = Rescale(Watermark(Img1, TextBoxR1.Text, Font1, Brush1, CInt(XBox1.Text), CInt(YBox1.Text), CInt(TSizeBox1.Text), True, Brush2, tX, tY, InterpolationMode.HighQualityBicubic), Form4.Width - 16, Form4.Height - 30, InterpolationMode.HighQualityBicubic)
+                Using Full As Image = Watermark(Img1, TextBoxR1.Text, Font1, Brush1, CInt(XBox1.Text), CInt(YBox1.Text), CInt(TSizeBox1.Text), True, Brush2, tX, tY, InterpolationMode.HighQualityBicubic)
+                    Form4.PictureBox4.Image = Rescale(Full, Form4.Width - 16, Form4.Height - 30, InterpolationMode.HighQualityBicubic)
+                End Using
             Else
-                Form4.PictureBox4.Image = Rescale(Watermark(Img1, TextBoxR1.Text, Font1, Brush1, CInt(XBox1.Text), CInt(YBox1.Text), CInt(TSizeBox1.Text), False, Brush2, tX, tY, InterpolationMode.HighQualityBicubic), Form4.Width - 16, Form4.Height - 30, InterpolationMode.HighQualityBicubic)
+                Using Full As Image = Watermark(Img1, TextBoxR1.Text, Font1, Brush1, CInt(XBox1.Text), CInt(YBox1.Text), CInt(TSizeBox1.Text), False, Brush2, tX, tY, InterpolationMode.HighQualityBicubic)
+                    Form4.PictureBox4.Image = Rescale(Full, Form4.Width - 16, Form4.Height - 30, InterpolationMode.HighQualityBicubic)
+                End Using
             End If
+            If Shown IsNot Nothing Then Shown.Dispose()
+            If Mini IsNot Nothing Then Mini.Dispose()
         Catch ex As Exception
 
         End Try

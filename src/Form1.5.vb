@@ -145,19 +145,23 @@ Partial Public Class Form1
                 'Export The Watermark
                 Try
                     '1. Color Brush
+                    If Brush1 IsNot Nothing Then Brush1.Dispose()
                     Brush1 = New SolidBrush(Drawing.Color.FromArgb(CInt(2.55 * CInt(OpaBox1.Text)), Color1))
 
                     '1. Color Brush
+                    If Brush2 IsNot Nothing Then Brush2.Dispose()
                     Brush2 = New SolidBrush(Drawing.Color.FromArgb(CInt(2.55 * CInt(OpaBox2.Text)), sColorBox1.BackColor))
 
                     ' The source Bitmap keeps its file locked until it is disposed, so it is
                     ' copied into Img1 and then released. This lets the output overwrite a source
                     ' in the same folder.
                     Bitmap = New Drawing.Bitmap(Path1)
+                    If Img1 IsNot Nothing Then Img1.Dispose()
                     Img1 = New Drawing.Bitmap(Bitmap)
                     Bitmap.Dispose()
 
                     'Font: Style
+                    If Font1 IsNot Nothing Then Font1.Dispose()
                     If ComboBox2.SelectedIndex = 0 Then
                         ' This chain covers all 16 combinations of bold, italic, underline and
                         ' strikeout, and each branch combines the matching FontStyle flags. CInt
@@ -260,6 +264,7 @@ Partial Public Class Form1
                     ElseIf Form2.RadioButtonB4.Checked = True Then
                         Marked.Save(IO.Path.Combine(Form2.PathBox2.Text, Form2.FolderBox0.Text, Path2 & ".tif"), System.Drawing.Imaging.ImageFormat.Tiff)
                     End If
+                    Marked.Dispose()
 
                     ' Counts only images that got through loading, drawing and the save step
                     ' without an exception.

@@ -113,6 +113,7 @@ Public Class Form3
                         Form1.ListView1.Items.Add(New ListViewItem(New String() {filename, w1, h1, shortfilename, w2, h2, "1"}))
                         inci = inci + 1
                     End If
+                    bmpImage1.Dispose()
 
                 Catch ex As System.IO.FileNotFoundException
 

@@ -84,7 +84,7 @@ Partial Class Startup1
         Me.MinimizeBox = False
         Me.Name = "Startup1"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.ResumeLayout(False)
 
     End Sub

@@ -50,6 +50,11 @@ Public Class ImageListTests
                    Assert.Equal(1, f.PictureBoxArray.Length)
                    Assert.Equal(107, f.PictureBoxArray(0).Width)
                    Assert.True(f.Label0c.Visible)
+
+                   Dim thumbnail = f.PictureBoxArray(0).Image
+                   OpenFile(f, Ui.MakeImage(Ui.NewFolder(), "two.png", 80, 40))
+                   Assert.Equal(2, f.Panel2.Controls.Count)
+                   Assert.True(Ui.Released(thumbnail))
                End Sub)
     End Sub
 

@@ -194,4 +194,13 @@ Friend Module Ui
         Return sum
     End Function
 
+    ''' <summary>True once the image is disposed: GDI+ then refuses to give its size.</summary>
+    Function Released(image As Image) As Boolean
+        Try
+            Return image.Width < 0
+        Catch ex As ArgumentException
+            Return True
+        End Try
+    End Function
+
 End Module

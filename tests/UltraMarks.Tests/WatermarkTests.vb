@@ -36,8 +36,10 @@ Public Class WatermarkTests
                                      Return moved
                                  End Function
 
+                   Dim shown = f.PictureBox1.Image, mini = Ui.Forms.Form4.PictureBox4.Image
                    f.TextBoxR1.Text = "Hi"
                    Assert.True(Changed(False))
+                   Assert.True(Ui.Released(shown) And Ui.Released(mini))
                    f.ComboBox3.Text = "20"
                    Assert.True(Ui.WaitFor(Function() f.TSizeBox1.Text = "20"))
                    Assert.True(Changed(False))
