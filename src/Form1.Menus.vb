@@ -48,7 +48,7 @@ Partial Public Class Form1
     ''' This fades out and then ends the process with End, so FormClosing and FormClosed handlers do
     ''' not run.
     ''' </summary>
-    Private Sub QuitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         TimerO.Enabled = False
         Dim y As Integer
         y = 100

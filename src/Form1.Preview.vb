@@ -65,7 +65,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' The dialog opens on the current colour, and on OK both colour buttons show the new one.
     ''' </summary>
-    Private Sub ColorButton1_Click(sender As System.Object, e As System.EventArgs) Handles ColorButton1a.Click
+    Private Sub ColorButton1a_Click(sender As System.Object, e As System.EventArgs) Handles ColorButton1a.Click
 
         Dim CD As New ColorDialog
         CD.Color = Color1

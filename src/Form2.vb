@@ -238,7 +238,7 @@ Public Class Form2
     ''' Runs every 250 ms and is the only place that enables Export. It needs an existing folder, a
     ''' checked format and at least one checked file that still exists.
     ''' </summary>
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles ValidTimer1.Tick
+    Private Sub ValidTimer1_Tick(sender As Object, e As EventArgs) Handles ValidTimer1.Tick
 
         'Validate path
         Dim isgo0 As Integer
