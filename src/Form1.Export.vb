@@ -69,11 +69,10 @@ Partial Public Class Form1
             End If
 
             'Populate Export Form
-            Dim j As Integer = 0
             Dim k As Integer
             Dim imagePath, itemText, baseName As String
 
-            For k = j To ListView1.Items.Count - 1
+            For k = 0 To ListView1.Items.Count - 1
                 ' Column 0 holds the full image path and column 3 the text carried into the export
                 ' list.
                 imagePath = ListView1.Items(k).SubItems(0).Text
@@ -131,8 +130,7 @@ Partial Public Class Form1
         Dim Bitmap As Bitmap
         Dim Marked As Drawing.Image
 
-        Dim j As Integer = 0
-        For k = j To Form2.ListView2.Items.Count - 1
+        For k = 0 To Form2.ListView2.Items.Count - 1
             ' Only rows that are both ticked and marked "1" in column 3 are exported. Column 3
             ' starts blank when the list is populated, so rows need that flag set before they take
             ' part.

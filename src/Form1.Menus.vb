@@ -371,7 +371,7 @@ Partial Public Class Form1
         'PictureBox1, PictureBoxL1
         PictureBoxL1.Parent = PictureBox1
         PictureBoxL1.BackColor = Color.Transparent
-        PictureBoxL1.Location() = New Point(1, 1)
+        PictureBoxL1.Location = New Point(1, 1)
 
     End Sub
 
@@ -545,8 +545,6 @@ Partial Public Class Form1
         Optional ByVal Quality As InterpolationMode = _
         InterpolationMode.HighQualityBicubic) As Image
 
-        Dim n As Integer
-
         If IsNothing(Source) Then
             Throw New NullReferenceException("Error: Source not defined...")
         End If
@@ -558,8 +556,7 @@ Partial Public Class Form1
         ' The width keeps the aspect ratio at a fixed height of 80, and the Double result is
         ' rounded on assignment. For example, 1600x1200 gives 1600 / (1200 / 80) = 106.67, so 107.
         rec.Width = (Source.Width / (Source.Height / 80))
-        n = 80
-        rec.Height = n
+        rec.Height = 80
 
         b = New Bitmap(rec.Width, rec.Height)
         g = Graphics.FromImage(b)
@@ -574,7 +571,6 @@ Partial Public Class Form1
              ByVal SizeW As Integer, ByVal SizeH As Integer) As Integer
 
         Dim scale As Double
-        Dim rec As Rectangle
 
         scale = SizeH / 80
         ' This must match the width formula in RescaleH80, because xDisplay sizes each box from
@@ -606,7 +602,7 @@ Partial Public Class Form1
         ReDim PictureBoxArray(xx)
 
         Dim i As Integer
-        For i = 0 To (xx) Step 1
+        For i = 0 To xx
 
             PictureBoxArray(i) = New PictureBox()
             Panel2.Controls.Add(PictureBoxArray(i))
@@ -623,7 +619,6 @@ Partial Public Class Form1
             PictureBoxArray(i).BackColor = Color.Aquamarine
 
             Dim fPict0 As String
-            Dim _image As Bitmap
 
             fPict0 = ListView1.Items(i).SubItems(0).Text
 

@@ -138,17 +138,14 @@ Partial Public Class Form1
         ' Copying here keeps Img1 clean, so dragging the text never piles up earlier marks.
         Dim Output As Bitmap = New Bitmap(Source)
         Dim G As Graphics = Graphics.FromImage(Output)
-        Dim Mask As New Bitmap(Source.Width, _
-        Source.Height)
         ' The shadow is drawn first so the main text lands on top of it, offset by distX and
         ' distY. For example, H = 40 and distX = 2 puts the shadow at x = 42.
         If TF1 = True Then
-            G.DrawString(wText, wFont, wBrush2, H + (distX), V + (distY))
+            G.DrawString(wText, wFont, wBrush2, H + distX, V + distY)
         End If
         G.DrawString(wText, wFont, wBrush1, H, V)
         G.InterpolationMode = Quality
         G.Dispose()
-        Mask.Dispose()
         Return Output
     End Function
 

@@ -33,7 +33,7 @@ Public Class Form5
             Me.Opacity = OpacityValue1 / 100
             Me.Refresh()
             System.Threading.Thread.Sleep(5)
-            OpacityValue1 += -10
+            OpacityValue1 -= 10
         Loop Until OpacityValue1 < 10
     End Sub
 
