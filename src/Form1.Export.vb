@@ -110,7 +110,7 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub xPort()
         Dim dX, dY As Integer
-        Dim XP As Integer = 0
+        Dim Exported As Integer = 0
 
         ' An empty shadow offset falls back to 2. Non-numeric text fails the implicit conversion,
         ' which is outside the Try, so it is not caught here.
@@ -126,8 +126,8 @@ Partial Public Class Form1
         End If
 
         Dim k As Integer
-        Dim Path1, Path2 As String
-        Dim Bitmap As Bitmap
+        Dim SourcePath, BaseName As String
+        Dim Loaded As Bitmap
         Dim Marked As Drawing.Image
 
         For k = 0 To Form2.ListView2.Items.Count - 1
@@ -137,8 +137,8 @@ Partial Public Class Form1
             If Form2.ListView2.Items.Item(k).Checked = True And Form2.ListView2.Items.Item(k).SubItems(3).Text = "1" Then
 
                 'Data In
-                Path1 = Form2.ListView2.Items(k).SubItems(2).Text
-                Path2 = Form2.ListView2.Items(k).SubItems(4).Text
+                SourcePath = Form2.ListView2.Items(k).SubItems(2).Text
+                BaseName = Form2.ListView2.Items(k).SubItems(4).Text
 
                 'Export The Watermark
                 Try
@@ -153,10 +153,10 @@ Partial Public Class Form1
                     ' The source Bitmap keeps its file locked until it is disposed, so it is
                     ' copied into Img1 and then released. This lets the output overwrite a source
                     ' in the same folder.
-                    Bitmap = New Drawing.Bitmap(Path1)
+                    Loaded = New Bitmap(SourcePath)
                     If Img1 IsNot Nothing Then Img1.Dispose()
-                    Img1 = New Drawing.Bitmap(Bitmap)
-                    Bitmap.Dispose()
+                    Img1 = New Bitmap(Loaded)
+                    Loaded.Dispose()
 
                     'Font: Style
                     If Font1 IsNot Nothing Then Font1.Dispose()
@@ -254,19 +254,19 @@ Partial Public Class Form1
                         ' does not exist, Save throws and the Catch handles it. Two sources with
                         ' the same base name in different folders write to the same file, and the
                         ' later one wins.
-                        Marked.Save(IO.Path.Combine(Form2.PathBox2.Text, Form2.FolderBox0.Text, Path2 & ".bmp"), System.Drawing.Imaging.ImageFormat.Bmp)
+                        Marked.Save(IO.Path.Combine(Form2.PathBox2.Text, Form2.FolderBox0.Text, BaseName & ".bmp"), System.Drawing.Imaging.ImageFormat.Bmp)
                     ElseIf Form2.RadioButtonB2.Checked = True Then
-                        Marked.Save(IO.Path.Combine(Form2.PathBox2.Text, Form2.FolderBox0.Text, Path2 & ".jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
+                        Marked.Save(IO.Path.Combine(Form2.PathBox2.Text, Form2.FolderBox0.Text, BaseName & ".jpg"), System.Drawing.Imaging.ImageFormat.Jpeg)
                     ElseIf Form2.RadioButtonB3.Checked = True Then
-                        Marked.Save(IO.Path.Combine(Form2.PathBox2.Text, Form2.FolderBox0.Text, Path2 & ".png"), System.Drawing.Imaging.ImageFormat.Png)
+                        Marked.Save(IO.Path.Combine(Form2.PathBox2.Text, Form2.FolderBox0.Text, BaseName & ".png"), System.Drawing.Imaging.ImageFormat.Png)
                     ElseIf Form2.RadioButtonB4.Checked = True Then
-                        Marked.Save(IO.Path.Combine(Form2.PathBox2.Text, Form2.FolderBox0.Text, Path2 & ".tif"), System.Drawing.Imaging.ImageFormat.Tiff)
+                        Marked.Save(IO.Path.Combine(Form2.PathBox2.Text, Form2.FolderBox0.Text, BaseName & ".tif"), System.Drawing.Imaging.ImageFormat.Tiff)
                     End If
                     Marked.Dispose()
 
                     ' Counts only images that got through loading, drawing and the save step
                     ' without an exception.
-                    XP = XP + 1
+                    Exported = Exported + 1
 
                 Catch ex As Exception
                     ' A failure on one image shows a message and moves on to the next row. The
@@ -277,10 +277,10 @@ Partial Public Class Form1
         Next
 
         ' Plural wording applies only from two upward.
-        If XP >= 2 Then
-            Form2.Label0.Text = AppTitle & " has created a folder labeled '" & Form2.FolderBox0.Text & "' to watermark " & XP & " images."
+        If Exported >= 2 Then
+            Form2.Label0.Text = AppTitle & " has created a folder labeled '" & Form2.FolderBox0.Text & "' to watermark " & Exported & " images."
         Else
-            Form2.Label0.Text = AppTitle & " has created a folder labeled '" & Form2.FolderBox0.Text & "' to watermark " & XP & " image."
+            Form2.Label0.Text = AppTitle & " has created a folder labeled '" & Form2.FolderBox0.Text & "' to watermark " & Exported & " image."
         End If
 
         Form2.Label0.ForeColor = Color.DodgerBlue

@@ -464,20 +464,20 @@ Partial Public Class Form1
                 Dim iW As String
                 Dim iH As String
 
-                Dim iJ As String
-                Dim iT As String
+                Dim iW80 As String
+                Dim iH80 As String
 
                 iW = img1.Width
                 iH = img1.Height
-                iJ = Height80(img1, img1.Width, img1.Height)
-                iT = "80"
+                iW80 = Height80(img1, img1.Width, img1.Height)
+                iH80 = "80"
                 img1.Dispose()
 
                 ' The columns are 0 full path, 1 width, 2 height, 3 file name, 4 thumbnail width
                 ' at height 80, 5 thumbnail height, and 6 "1". Other code reads them by these
                 ' positions.
                 ListView1.Items.Add(New ListViewItem( _
-                    New String() {Spath0, iW, iH, Sfile0, iJ, iT, "1"}))
+                    New String() {Spath0, iW, iH, Sfile0, iW80, iH80, "1"}))
 
 
                 xDisplay()

@@ -3,11 +3,11 @@ Imports System.IO
 Public Class Form3
 
     Private Sub Form3_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        Dim xy = ""
-        If xy = "" Then
+        Dim Form3Title = ""
+        If Form3Title = "" Then
             Me.Text = Form1.AppTitle
         Else
-            Me.Text = xy
+            Me.Text = Form3Title
         End If
 
         Form1.Form3Box1.Text = "1"
@@ -67,15 +67,15 @@ Public Class Form3
         Dim DragDropData As Array, j As Integer
         DragDropData = e.Data.GetData(DataFormats.FileDrop)
 
-        Dim inci = 0
+        Dim Listed = 0
 
         For j = 0 To DragDropData.Length - 1
-            Dim xe As New FileInfo(DragDropData(j))
-            Dim ext As String = LCase(xe.Extension)
-            If (xe.Attributes And FileAttributes.Directory) <> FileAttributes.Directory AndAlso (ext = ".bmp" Or ext = ".jpg" Or ext = ".jpeg" Or ext = ".png" Or ext = ".tif" Or ext = ".tiff") Then
-                ' A file that fails to load is skipped silently and not counted in inci.
+            Dim DroppedFile As New FileInfo(DragDropData(j))
+            Dim ext As String = LCase(DroppedFile.Extension)
+            If (DroppedFile.Attributes And FileAttributes.Directory) <> FileAttributes.Directory AndAlso (ext = ".bmp" Or ext = ".jpg" Or ext = ".jpeg" Or ext = ".png" Or ext = ".tif" Or ext = ".tiff") Then
+                ' A file that fails to load is skipped silently and not counted in Listed.
                 Try
-                    Dim filename As String = xe.FullName
+                    Dim filename As String = DroppedFile.FullName
                     Dim shortfilename As String = System.IO.Path.GetFileName(filename)
 
                     Dim bmpImage As New System.Drawing.Bitmap(filename)
@@ -85,19 +85,19 @@ Public Class Form3
 
                     bmpImage.Dispose()
 
-                    Dim ExistSW1 As String
-                    Dim incl = 0
+                    Dim ListedName As String
+                    Dim SameNamed = 0
                     ' Duplicates are matched on file name only (column 3), so a same-named file
                     ' from another folder is skipped and not counted.
                     For i = 0 To Form1.ListView1.Items.Count - 1
-                        ExistSW1 = Form1.ListView1.Items(i).SubItems(3).Text
+                        ListedName = Form1.ListView1.Items(i).SubItems(3).Text
 
-                        If ExistSW1 = shortfilename Then
-                            incl = incl + 1
+                        If ListedName = shortfilename Then
+                            SameNamed = SameNamed + 1
                         End If
                     Next
 
-                    If incl = 0 Then
+                    If SameNamed = 0 Then
                         Dim w1, w2 As String
                         Dim h1, h2 As String
 
@@ -111,7 +111,7 @@ Public Class Form3
                         ' The column order is full path, width, height, file name, scaled width,
                         ' "80", "1"; the duplicate check above reads column 3.
                         Form1.ListView1.Items.Add(New ListViewItem(New String() {filename, w1, h1, shortfilename, w2, h2, "1"}))
-                        inci = inci + 1
+                        Listed = Listed + 1
                     End If
                     bmpImage1.Dispose()
 
@@ -125,12 +125,12 @@ Public Class Form3
             End If
         Next
 
-        If inci = 0 Then
+        If Listed = 0 Then
             Form1.Label0b.Text = "No image has been listed."
-        ElseIf inci = 1 Then
+        ElseIf Listed = 1 Then
             Form1.Label0b.Text = Form1.AppTitle & " has listed 1 image."
         Else
-            Form1.Label0b.Text = Form1.AppTitle & " has listed " & inci & " images."
+            Form1.Label0b.Text = Form1.AppTitle & " has listed " & Listed & " images."
         End If
 
         Form1.Label0b.ForeColor = Color.DodgerBlue
@@ -149,10 +149,10 @@ Public Class Form3
     End Sub
 
     Private Function Height80(ByVal Source As Image, ByVal SizeW As Integer, ByVal SizeH As Integer) As Integer
-        ' Scales the width to an 80-pixel height, e.g. 1600x1200 gives Size 15 and a width of 107
+        ' Scales the width to an 80-pixel height, e.g. 1600x1200 gives scale 15 and a width of 107
         ' after rounding to Integer.
-        Dim Size As Double = SizeH / 80
-        Return SizeW / Size
+        Dim scale As Double = SizeH / 80
+        Return SizeW / scale
     End Function
 
 End Class
