@@ -21,11 +21,11 @@ Partial Public Class Form1
             ' throws, the general Catch drops it silently, and nothing is saved.
             doc2.Load(settingsxml0)
 
-            Dim cta As XmlNode = doc2.SelectSingleNode("Data/WinLeft")
-            Dim ctad As XmlNode = doc2.SelectSingleNode("Data/WinTop")
+            Dim LeftNode As XmlNode = doc2.SelectSingleNode("Data/WinLeft")
+            Dim TopNode As XmlNode = doc2.SelectSingleNode("Data/WinTop")
 
-            cta.InnerText = Me.Left
-            ctad.InnerText = Me.Top
+            LeftNode.InnerText = Me.Left
+            TopNode.InnerText = Me.Top
 
             doc2.Save(settingsxml0)
 
@@ -654,17 +654,17 @@ Partial Public Class Form1
 
     Private Sub PictureBoxArray_MouseClick(ByVal sender As Object, ByVal e As System.EventArgs)
 
-        Dim iCount As Integer
+        Dim iRow As Integer
         ' This recovers the row index from the name set in xDisplay, so "Pict3" gives row 3.
-        iCount = Replace(CType(sender, PictureBox).Name, "Pict", "")
+        iRow = Replace(CType(sender, PictureBox).Name, "Pict", "")
 
-        IndexBox1.Text = iCount
+        IndexBox1.Text = iRow
         iSelect = True
 
-        PathBox1.Text = ListView1.Items(iCount).SubItems(0).Text
-        ToolTip1.SetToolTip(PathBox1, ListView1.Items(iCount).SubItems(0).Text)
-        WidthBox1.Text = ListView1.Items(iCount).SubItems(1).Text
-        HeightBox1.Text = ListView1.Items(iCount).SubItems(2).Text
+        PathBox1.Text = ListView1.Items(iRow).SubItems(0).Text
+        ToolTip1.SetToolTip(PathBox1, ListView1.Items(iRow).SubItems(0).Text)
+        WidthBox1.Text = ListView1.Items(iRow).SubItems(1).Text
+        HeightBox1.Text = ListView1.Items(iRow).SubItems(2).Text
 
         xChange()
 

@@ -123,7 +123,7 @@ Partial Public Class Form1
     ByVal H As Integer, _
     ByVal V As Integer, _
     ByVal fSize As Integer, _
-    ByVal TF1 As Boolean, _
+    ByVal WithShadow As Boolean, _
     ByVal wBrush2 As Brush, _
     ByVal distX As Integer, _
     ByVal distY As Integer, _
@@ -140,7 +140,7 @@ Partial Public Class Form1
         Dim G As Graphics = Graphics.FromImage(Output)
         ' The shadow is drawn first so the main text lands on top of it, offset by distX and
         ' distY. For example, H = 40 and distX = 2 puts the shadow at x = 42.
-        If TF1 = True Then
+        If WithShadow = True Then
             G.DrawString(wText, wFont, wBrush2, H + distX, V + distY)
         End If
         G.DrawString(wText, wFont, wBrush1, H, V)

@@ -64,16 +64,16 @@ Partial Public Class Form1
             Me.Height = B02_Read.set0d
 
             'Resize controls in window'
-            Dim NewTextboxR1widthr As Integer = Me.Width - 56
+            Dim NewPanelWidth As Integer = Me.Width - 56
             ' These offsets must match Form1_Resize. For example, an 800 x 600 window gives the
             ' panels a width of 744 and Panel1 a height of 270.
-            Dim NewTextboxR1heightr As Integer = Me.Height - 330
+            Dim NewPanelHeight As Integer = Me.Height - 330
 
             'Resize Controls'
-            Panel1.Width = NewTextboxR1widthr
-            Panel1.Height = NewTextboxR1heightr
-            Panel2.Width = NewTextboxR1widthr
-            PictureBox0.Width = NewTextboxR1widthr
+            Panel1.Width = NewPanelWidth
+            Panel1.Height = NewPanelHeight
+            Panel2.Width = NewPanelWidth
+            PictureBox0.Width = NewPanelWidth
 
             'Display current window size
             Label0a.Text = "Window size: " & Me.Width & " x " & Me.Height & " px"
@@ -152,15 +152,15 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Form1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
 
-        Dim NewTextboxR1widthr As Integer = Me.Width - 56
-        Dim NewTextboxR1heightr As Integer = Me.Height - 330
+        Dim NewPanelWidth As Integer = Me.Width - 56
+        Dim NewPanelHeight As Integer = Me.Height - 330
 
         'Resize Controls'
-        Panel1.Width = NewTextboxR1widthr
-        Panel1.Height = NewTextboxR1heightr
-        Panel2.Width = NewTextboxR1widthr
+        Panel1.Width = NewPanelWidth
+        Panel1.Height = NewPanelHeight
+        Panel2.Width = NewPanelWidth
 
-        PictureBox0.Width = NewTextboxR1widthr
+        PictureBox0.Width = NewPanelWidth
 
         'Display current window size
         Label0a.Text = "Window size: " & Me.Width & " x " & Me.Height & " px"
