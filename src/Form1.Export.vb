@@ -4,8 +4,6 @@ Imports System.Drawing.Text
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Global variables for Image Watermarking
-
     Private Sub SetButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetButton1.Click
         If Form5Box1.Text <> "1" Then
             Form5.Show()
@@ -142,11 +140,11 @@ Partial Public Class Form1
 
                 'Export The Watermark
                 Try
-                    '1. Color Brush
+                    'Color Brush
                     If Brush1 IsNot Nothing Then Brush1.Dispose()
                     Brush1 = New SolidBrush(Drawing.Color.FromArgb(CInt(2.55 * CInt(OpaBox1.Text)), Color1))
 
-                    '1. Color Brush
+                    'Shadow Brush
                     If Brush2 IsNot Nothing Then Brush2.Dispose()
                     Brush2 = New SolidBrush(Drawing.Color.FromArgb(CInt(2.55 * CInt(OpaBox2.Text)), sColorBox1.BackColor))
 
